@@ -38,7 +38,6 @@ Partial Public Class Form1
     Private Sub ResetBtn_Click(ByVal ch As Integer)
         If Not teltavexUsbIoBit(DevId, ch, False) Then
             MsgBox("失敗しました")
-        Else
         End If
 
     End Sub
@@ -72,7 +71,6 @@ Partial Public Class Form1
     Private Sub SetBtn_Click(ByVal ch As Integer)
         If Not teltavexUsbIoBit(DevId, ch, True) Then
             MsgBox("失敗しました")
-        Else
         End If
     End Sub
 
@@ -104,8 +102,7 @@ Partial Public Class Form1
         Dim data As Integer
         ' A failed readback shows no message and leaves every label at its last text; this runs on
         ' every 300 ms tick.
-        If Not teltavexUsbIoReadback(DevId, data) Then
-        Else
+        If teltavexUsbIoReadback(DevId, data) Then
             ' Bit n of the readback word is channel n, shown as "Ch(n+1)" on the form; e.g. data =
             ' 5 (binary 101) shows channels 0 and 2 ON and the rest OFF. A nonzero And result
             ' counts as True.
